@@ -330,10 +330,10 @@ Partial Public Class Form1
             If mouth_image(terget_no, 1) <> "" Then
                 ' The path is relative to the working directory. An empty mouth_image name means
                 ' the button gets no picture.
-                Button3.Image = Image.FromFile("image\" & mouth_image(terget_no, 1))
+                Button3.Image = Image.FromFile("image/" & mouth_image(terget_no, 1))
             End If
             If mouth_image(terget_no, 2) <> "" Then
-                Button5.Image = Image.FromFile("image\" & mouth_image(terget_no, 2))
+                Button5.Image = Image.FromFile("image/" & mouth_image(terget_no, 2))
             End If
         Else
             Button3.Text = "♪"

@@ -695,15 +695,15 @@ Partial Public Class Form1
         ' or is drawn at random, and the same swap still applies.
         If (RadioButton4.Checked And voice_change_flg = 0) Or (RadioButton5.Checked And voice_change_flg = 1) Then
             If CheckBox1.Checked Then
-                wav_file = "voice\woman\2X\" & wav
+                wav_file = "voice/woman/2X/" & wav
             Else
-                wav_file = "voice\woman\1X\" & wav
+                wav_file = "voice/woman/1X/" & wav
             End If
         ElseIf (RadioButton4.Checked And voice_change_flg = 1) Or (RadioButton5.Checked And voice_change_flg = 0) Then
             If CheckBox1.Checked Then
-                wav_file = "voice\man\2X\" & wav
+                wav_file = "voice/man/2X/" & wav
             Else
-                wav_file = "voice\man\1X\" & wav
+                wav_file = "voice/man/1X/" & wav
             End If
         Else
             If RadioButton7.Checked Then
@@ -718,15 +718,15 @@ Partial Public Class Form1
             End If
             If (voice_flip_flg = 0 And voice_change_flg = 0) Or (voice_flip_flg = 1 And voice_change_flg = 1) Then
                 If CheckBox1.Checked Then
-                    wav_file = "voice\woman\2X\" & wav
+                    wav_file = "voice/woman/2X/" & wav
                 Else
-                    wav_file = "voice\woman\1X\" & wav
+                    wav_file = "voice/woman/1X/" & wav
                 End If
             Else
                 If CheckBox1.Checked Then
-                    wav_file = "voice\man\2X\" & wav
+                    wav_file = "voice/man/2X/" & wav
                 Else
-                    wav_file = "voice\man\1X\" & wav
+                    wav_file = "voice/man/1X/" & wav
                 End If
             End If
         End If
@@ -743,7 +743,7 @@ Partial Public Class Form1
 
         ' no_signal "1" silences only the signal sounds, not the spoken words.
         If My.Settings.no_signal = "1" Then Exit Sub
-        wav_file = "signal\" & wav
+        wav_file = "signal/" & wav
         My.Computer.Audio.Play(wav_file, AudioPlayMode.Background)
 
     End Sub

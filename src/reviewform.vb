@@ -67,9 +67,9 @@ Public Class ReviewForm
         set_voice_sw()
         Dim PlayFile As String
         If terget_sw = 1 Then
-            PlayFile = "voice\woman\1X\" & p_review_file_name(start_num, 1)
+            PlayFile = "voice/woman/1X/" & p_review_file_name(start_num, 1)
         Else
-            PlayFile = "voice\man\1X\" & p_review_file_name(start_num, 1)
+            PlayFile = "voice/man/1X/" & p_review_file_name(start_num, 1)
         End If
         My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
     End Sub
@@ -78,9 +78,9 @@ Public Class ReviewForm
         set_voice_sw()
         Dim PlayFile As String
         If terget_sw = 1 Then
-            PlayFile = "voice\woman\1X\" & p_review_file_name(start_num, 2)
+            PlayFile = "voice/woman/1X/" & p_review_file_name(start_num, 2)
         Else
-            PlayFile = "voice\man\1X\" & p_review_file_name(start_num, 2)
+            PlayFile = "voice/man/1X/" & p_review_file_name(start_num, 2)
         End If
         My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
     End Sub
@@ -89,9 +89,9 @@ Public Class ReviewForm
         set_voice_sw()
         Dim PlayFile As String
         If terget_sw = 1 Then
-            PlayFile = "voice\woman\1X\" & p_review_file_name(start_num + 1, 1)
+            PlayFile = "voice/woman/1X/" & p_review_file_name(start_num + 1, 1)
         Else
-            PlayFile = "voice\man\1X\" & p_review_file_name(start_num + 1, 1)
+            PlayFile = "voice/man/1X/" & p_review_file_name(start_num + 1, 1)
         End If
         My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
     End Sub
@@ -100,9 +100,9 @@ Public Class ReviewForm
         set_voice_sw()
         Dim PlayFile As String
         If terget_sw = 1 Then
-            PlayFile = "voice\woman\1X\" & p_review_file_name(start_num + 1, 2)
+            PlayFile = "voice/woman/1X/" & p_review_file_name(start_num + 1, 2)
         Else
-            PlayFile = "voice\man\1X\" & p_review_file_name(start_num + 1, 2)
+            PlayFile = "voice/man/1X/" & p_review_file_name(start_num + 1, 2)
         End If
         My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
     End Sub
@@ -111,9 +111,9 @@ Public Class ReviewForm
         set_voice_sw()
         Dim PlayFile As String
         If terget_sw = 1 Then
-            PlayFile = "voice\woman\1X\" & p_review_file_name(start_num + 2, 1)
+            PlayFile = "voice/woman/1X/" & p_review_file_name(start_num + 2, 1)
         Else
-            PlayFile = "voice\man\1X\" & p_review_file_name(start_num + 2, 1)
+            PlayFile = "voice/man/1X/" & p_review_file_name(start_num + 2, 1)
         End If
         My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
     End Sub
@@ -122,9 +122,9 @@ Public Class ReviewForm
         set_voice_sw()
         Dim PlayFile As String
         If terget_sw = 1 Then
-            PlayFile = "voice\woman\1X\" & p_review_file_name(start_num + 2, 2)
+            PlayFile = "voice/woman/1X/" & p_review_file_name(start_num + 2, 2)
         Else
-            PlayFile = "voice\man\1X\" & p_review_file_name(start_num + 2, 2)
+            PlayFile = "voice/man/1X/" & p_review_file_name(start_num + 2, 2)
         End If
         My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
     End Sub
@@ -138,9 +138,9 @@ Public Class ReviewForm
             set_voice_sw()
             Dim PlayFile As String
             If terget_sw = 1 Then
-                PlayFile = "voice\man\1X\" & p_review_file_name(start_num, 1)
+                PlayFile = "voice/man/1X/" & p_review_file_name(start_num, 1)
             Else
-                PlayFile = "voice\woman\1X\" & p_review_file_name(start_num, 1)
+                PlayFile = "voice/woman/1X/" & p_review_file_name(start_num, 1)
             End If
             My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
         End If
@@ -151,9 +151,9 @@ Public Class ReviewForm
             set_voice_sw()
             Dim PlayFile As String
             If terget_sw = 1 Then
-                PlayFile = "voice\man\1X\" & p_review_file_name(start_num, 2)
+                PlayFile = "voice/man/1X/" & p_review_file_name(start_num, 2)
             Else
-                PlayFile = "voice\woman\1X\" & p_review_file_name(start_num, 2)
+                PlayFile = "voice/woman/1X/" & p_review_file_name(start_num, 2)
             End If
             My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
         End If
@@ -164,9 +164,9 @@ Public Class ReviewForm
             set_voice_sw()
             Dim PlayFile As String
             If terget_sw = 1 Then
-                PlayFile = "voice\man\1X\" & p_review_file_name(start_num + 1, 1)
+                PlayFile = "voice/man/1X/" & p_review_file_name(start_num + 1, 1)
             Else
-                PlayFile = "voice\woman\1X\" & p_review_file_name(start_num + 1, 1)
+                PlayFile = "voice/woman/1X/" & p_review_file_name(start_num + 1, 1)
             End If
             My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
         End If
@@ -178,9 +178,9 @@ Public Class ReviewForm
             set_voice_sw()
             Dim PlayFile As String
             If terget_sw = 1 Then
-                PlayFile = "voice\man\1X\" & p_review_file_name(start_num + 1, 2)
+                PlayFile = "voice/man/1X/" & p_review_file_name(start_num + 1, 2)
             Else
-                PlayFile = "voice\woman\1X\" & p_review_file_name(start_num + 1, 2)
+                PlayFile = "voice/woman/1X/" & p_review_file_name(start_num + 1, 2)
             End If
             My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
         End If
@@ -191,9 +191,9 @@ Public Class ReviewForm
             set_voice_sw()
             Dim PlayFile As String
             If terget_sw = 1 Then
-                PlayFile = "voice\man\1X\" & p_review_file_name(start_num + 2, 1)
+                PlayFile = "voice/man/1X/" & p_review_file_name(start_num + 2, 1)
             Else
-                PlayFile = "voice\woman\1X\" & p_review_file_name(start_num + 2, 1)
+                PlayFile = "voice/woman/1X/" & p_review_file_name(start_num + 2, 1)
             End If
             My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
         End If
@@ -204,9 +204,9 @@ Public Class ReviewForm
             set_voice_sw()
             Dim PlayFile As String
             If terget_sw = 1 Then
-                PlayFile = "voice\man\1X\" & p_review_file_name(start_num + 2, 2)
+                PlayFile = "voice/man/1X/" & p_review_file_name(start_num + 2, 2)
             Else
-                PlayFile = "voice\woman\1X\" & p_review_file_name(start_num + 2, 2)
+                PlayFile = "voice/woman/1X/" & p_review_file_name(start_num + 2, 2)
             End If
             My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
         End If
@@ -347,10 +347,10 @@ Public Class ReviewForm
         If p_review_mouth_image(start_num, 1) <> "" Then
             ' Image paths are relative and resolve against the process's current directory, as the
             ' voice and signal paths do. An empty image name leaves the button without a picture.
-            Button11.Image = Bitmap.FromFile("image\" & p_review_mouth_image(start_num, 1))
+            Button11.Image = Bitmap.FromFile("image/" & p_review_mouth_image(start_num, 1))
         End If
         If p_review_mouth_image(start_num, 2) <> "" Then
-            Button12.Image = Bitmap.FromFile("image\" & p_review_mouth_image(start_num, 2))
+            Button12.Image = Bitmap.FromFile("image/" & p_review_mouth_image(start_num, 2))
         End If
 
         '行2
@@ -363,10 +363,10 @@ Public Class ReviewForm
             Button21.Text = p_review_hint(start_num + 1, 1) & "♪"
             Button22.Text = p_review_hint(start_num + 1, 2) & "♪"
             If p_review_mouth_image(start_num + 1, 1) <> "" Then
-                Button21.Image = Bitmap.FromFile("image\" & p_review_mouth_image(start_num + 1, 1))
+                Button21.Image = Bitmap.FromFile("image/" & p_review_mouth_image(start_num + 1, 1))
             End If
             If p_review_mouth_image(start_num + 1, 2) <> "" Then
-                Button22.Image = Bitmap.FromFile("image\" & p_review_mouth_image(start_num + 1, 2))
+                Button22.Image = Bitmap.FromFile("image/" & p_review_mouth_image(start_num + 1, 2))
             End If
         Else
             ' An empty file name in column 1 means the page has no pair in this row. The row is
@@ -393,10 +393,10 @@ Public Class ReviewForm
             Button31.Text = p_review_hint(start_num + 2, 1) & "♪"
             Button32.Text = p_review_hint(start_num + 2, 2) & "♪"
             If p_review_mouth_image(start_num + 2, 1) <> "" Then
-                Button31.Image = Bitmap.FromFile("image\" & p_review_mouth_image(start_num + 2, 1))
+                Button31.Image = Bitmap.FromFile("image/" & p_review_mouth_image(start_num + 2, 1))
             End If
             If p_review_mouth_image(start_num + 2, 2) <> "" Then
-                Button32.Image = Bitmap.FromFile("image\" & p_review_mouth_image(start_num + 2, 2))
+                Button32.Image = Bitmap.FromFile("image/" & p_review_mouth_image(start_num + 2, 2))
             End If
         Else
             Button5.Enabled = False
@@ -513,9 +513,9 @@ Public Class ReviewForm
         'サウンドファイルを再生するプログラム
         set_voice_sw()
         If terget_sw = 1 Then
-            My.Computer.Audio.Play("voice\woman\1X\" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/woman/1X/" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
         Else
-            My.Computer.Audio.Play("voice\man\1X\" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/man/1X/" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
         End If
     End Sub
 
@@ -536,9 +536,9 @@ Public Class ReviewForm
         ' 1 goes to the man folder. Used by right-click on the replay button and by the Down key.
         set_voice_sw()
         If terget_sw = 1 Then
-            My.Computer.Audio.Play("voice\man\1X\" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/man/1X/" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
         Else
-            My.Computer.Audio.Play("voice\woman\1X\" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/woman/1X/" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
         End If
     End Sub
 
@@ -571,9 +571,9 @@ Public Class ReviewForm
         'サウンドファイルを再生するプログラム
         set_voice_sw()
         If terget_sw = 1 Then
-            My.Computer.Audio.Play("voice\woman\1X\" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/woman/1X/" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
         Else
-            My.Computer.Audio.Play("voice\man\1X\" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/man/1X/" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
         End If
     End Sub
 
@@ -586,9 +586,9 @@ Public Class ReviewForm
     Public Sub repeat_sw2()
         set_voice_sw()
         If terget_sw = 1 Then
-            My.Computer.Audio.Play("voice\man\1X\" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/man/1X/" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
         Else
-            My.Computer.Audio.Play("voice\woman\1X\" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/woman/1X/" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
         End If
     End Sub
 
@@ -622,9 +622,9 @@ Public Class ReviewForm
         'サウンドファイルを再生するプログラム
         set_voice_sw()
         If terget_sw = 1 Then
-            My.Computer.Audio.Play("voice\woman\1X\" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/woman/1X/" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
         Else
-            My.Computer.Audio.Play("voice\man\1X\" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/man/1X/" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
         End If
     End Sub
 
@@ -638,9 +638,9 @@ Public Class ReviewForm
     Public Sub repeat_sw3()
         set_voice_sw()
         If terget_sw = 1 Then
-            My.Computer.Audio.Play("voice\man\1X\" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/man/1X/" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
         Else
-            My.Computer.Audio.Play("voice\woman\1X\" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/woman/1X/" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
         End If
     End Sub
 
@@ -818,9 +818,9 @@ Public Class ReviewForm
         terget_no = rand_no.Next(1, 3)
         set_voice_sw()
         If terget_sw = 1 Then
-            My.Computer.Audio.Play("voice\woman\1X\" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/woman/1X/" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
         Else
-            My.Computer.Audio.Play("voice\man\1X\" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/man/1X/" & p_review_file_name(start_num, terget_no), AudioPlayMode.Background)    '再生開始
         End If
 
 
@@ -831,9 +831,9 @@ Public Class ReviewForm
         terget_no = rand_no.Next(1, 3)
         set_voice_sw()
         If terget_sw = 1 Then
-            My.Computer.Audio.Play("voice\woman\1X\" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/woman/1X/" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
         Else
-            My.Computer.Audio.Play("voice\man\1X\" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/man/1X/" & p_review_file_name(start_num + 1, terget_no), AudioPlayMode.Background)    '再生開始
         End If
     End Sub
 
@@ -842,9 +842,9 @@ Public Class ReviewForm
         terget_no = rand_no.Next(1, 3)
         set_voice_sw()
         If terget_sw = 1 Then
-            My.Computer.Audio.Play("voice\woman\1X\" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/woman/1X/" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
         Else
-            My.Computer.Audio.Play("voice\man\1X\" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
+            My.Computer.Audio.Play("voice/man/1X/" & p_review_file_name(start_num + 2, terget_no), AudioPlayMode.Background)    '再生開始
         End If
 
     End Sub
@@ -1270,7 +1270,7 @@ Public Class ReviewForm
     Sub PlayBackgroundSignalFile(ByVal wav As Object)
         If My.Settings.no_signal = "1" Then Exit Sub
         Dim PlayFile As String
-        PlayFile = "signal\" & wav
+        PlayFile = "signal/" & wav
         My.Computer.Audio.Play(PlayFile, AudioPlayMode.Background)    '再生開始
     End Sub
 
