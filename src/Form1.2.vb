@@ -49,7 +49,7 @@ Partial Public Class Form1
     Private ans_pos As Integer
     Private slept As Boolean
     Private stage_clear As Boolean
-    Private rand_no As Random
+    Private rand_no As New Random
 
 #End Region
 

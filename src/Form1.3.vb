@@ -575,8 +575,17 @@ Partial Public Class Form1
     End Sub
     Public Sub set_sound_inf_init()
         ' Upper bound 239 matches the highest sound number used by any stage range.
+        ReDim file_name(239, 2)
+        ReDim spell(239, 2)
+        ReDim spell_mark_start(239, 2)
+        ReDim spell_mark_length(239, 2)
+        ReDim phonetic(239, 2)
+        ReDim phonetic_mark_start(239, 2)
+        ReDim phonetic_mark_length(239, 2)
+        ReDim hint(239, 2)
         ReDim mouth_image(239, 2)
         ReDim last_e(239, 2)
+        ReDim mean(239, 2)
 
     End Sub
 

@@ -23,6 +23,9 @@ Partial Class MDIParent1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.MenuStrip = New System.Windows.Forms.MenuStrip()
+        Me.SelectToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ScoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OptionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LicenseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusStrip = New System.Windows.Forms.StatusStrip()
@@ -34,11 +37,26 @@ Partial Class MDIParent1
         '
         'MenuStrip
         '
-        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LicenseToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelectToolStripMenuItem, Me.ScoreToolStripMenuItem, Me.OptionToolStripMenuItem, Me.LicenseToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip.Name = "MenuStrip"
         Me.MenuStrip.Size = New System.Drawing.Size(900, 24)
         Me.MenuStrip.TabIndex = 0
+        '
+        'SelectToolStripMenuItem
+        '
+        Me.SelectToolStripMenuItem.Name = "SelectToolStripMenuItem"
+        Me.SelectToolStripMenuItem.Text = "ステージ選択"
+        '
+        'ScoreToolStripMenuItem
+        '
+        Me.ScoreToolStripMenuItem.Name = "ScoreToolStripMenuItem"
+        Me.ScoreToolStripMenuItem.Text = "トレーニング状況"
+        '
+        'OptionToolStripMenuItem
+        '
+        Me.OptionToolStripMenuItem.Name = "OptionToolStripMenuItem"
+        Me.OptionToolStripMenuItem.Text = "オプション"
         '
         'LicenseToolStripMenuItem
         '
@@ -89,6 +107,9 @@ Partial Class MDIParent1
 
     End Sub
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents SelectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LicenseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip

@@ -30,6 +30,40 @@ Public Class MDIParent1
         p_mdi_Width = Me.Width
         p_mdi_Height = Me.Height
 
+        ShowSelectForm()
+
+    End Sub
+
+    Private Sub SelectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectToolStripMenuItem.Click
+        ShowSelectForm()
+    End Sub
+
+    ''' <summary>
+    ''' The stage selection stays open at the left; a closed one is opened again.
+    ''' </summary>
+    Private Sub ShowSelectForm()
+        Dim Select_Form1 As Select_Form
+        For Each ChildForm As Form In Me.MdiChildren
+            If TypeOf ChildForm Is Select_Form Then
+                ChildForm.Activate()
+                Exit Sub
+            End If
+        Next
+        Select_Form1 = New Select_Form
+        Select_Form1.MdiParent = Me
+        Select_Form1.Show()
+    End Sub
+
+    Private Sub ScoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScoreToolStripMenuItem.Click
+        Dim score1 As New score
+        score1.ShowDialog()
+    End Sub
+
+    Private Sub OptionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionToolStripMenuItem.Click
+        Dim Option_Form1 As New Option_Form
+        ' Opens at the オプション tab.
+        p_where_from = ""
+        Option_Form1.ShowDialog()
     End Sub
 
     Private Sub LicenseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LicenseToolStripMenuItem.Click

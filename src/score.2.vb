@@ -1,12 +1,19 @@
 Partial Public Class score
     Inherits System.Windows.Forms.Form
 
+    Dim w_progress As Integer
+    Dim w_date As String
+    Dim w_hour As Long
+    Dim w_min As Integer
+    Dim w_sec As Integer
+    Dim w_total_time As Integer
+
     ''' <summary>
     ''' Fills the results screen for all twelve items from My.Settings and only reads settings,
     ''' never writes them. Each item follows the same steps: target label, progress bar, best score
     ''' and date, latest score and date, time spent.
     ''' </summary>
-    Private Sub score_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub score_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '現在時刻（ラベル2にセット）
         Label2.Text = Date.Now
 

@@ -13,7 +13,7 @@ Partial Public Class score
     ''' Resets all five columns of every row, plus TextBox2, TextBox3 and TextBox4. Columns 1 and 5
     ''' go back to "0" and columns 2 to 4 go back to empty. TextBox1 keeps its reports.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         'テキストボックスのクリア
 
         TextBox011.Text = "0"
@@ -92,7 +92,7 @@ Partial Public Class score
     ''' Builds one fixed-width text block from the current box values and places it ahead of the
     ''' earlier reports.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         'トレーニング状況をレポートする
         w_memo = vbNewLine + "------------[ トレーニング状況 " + Label2.Text + " ]------------" + vbNewLine
         w_memo = w_memo + "ステージ 自己ベスト・更新日  直近スコア・更新日   累計時間" + vbNewLine
@@ -146,7 +146,7 @@ Partial Public Class score
     ''' Clears only columns 1 and 2. The other columns and the totals in TextBox2 to TextBox4 are
     ''' left as they are.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         'スコア　クリア
 
         TextBox011.Text = "0"
@@ -180,7 +180,7 @@ Partial Public Class score
     ''' <summary>
     ''' Removes every prepended report at once, with no way to keep part of it.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         'トレーニング状況　クリア
 
         TextBox1.Text = ""
@@ -190,7 +190,7 @@ Partial Public Class score
     ''' <summary>
     ''' Clears only columns 3 and 5 on every row. Column 4 is reset only by Button3.
     ''' </summary>
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         'トレーニング時間クリア
 
         TextBox013.Text = ""

@@ -79,7 +79,7 @@ Partial Public Class score
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
     Friend WithEvents Button9 As System.Windows.Forms.Button
 
-    Private ChildForm As MSG_Form
+    Private ChildForm As New MSG_Form
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
@@ -89,7 +89,7 @@ Partial Public Class score
     ''' Copies every stage field into My.Settings, saves once, confirms and closes. Fields are
     ''' stored as typed, with no trimming or checking.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         My.Settings.hs1 = TextBox011.Text
         My.Settings.hs2 = TextBox021.Text
@@ -225,7 +225,7 @@ Partial Public Class score
     ''' <summary>
     ''' Closes without assigning or saving anything, so edits made on this screen are discarded.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
 End Class
