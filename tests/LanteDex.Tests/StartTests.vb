@@ -3,16 +3,17 @@
 Public Class StartTests
 
     <Fact>
-    Public Sub MainFormOpensWithStatusBarAndWithoutLicence()
-        LanteDex.My.MySettings.Default.Reset()
-        Dim main As MDIParent1 = LanteDex.My.MyProject.Forms.MDIParent1
-        main.Show()
-        Application.DoEvents()
-        Assert.True(main.IsMdiContainer)
-        Assert.True(main.ToolStripStatusLabel.Visible)
-        Assert.True(main.ToolStripStatusLabel1.Visible)
-        Assert.True(p_license_ng)
-        main.Close()
+    Public Sub MainFormOpensWithStatusBarStageSelectionAndWithoutLicence()
+        Dim main As MDIParent1 = ShowMain()
+        Try
+            Assert.True(main.IsMdiContainer)
+            Assert.True(main.ToolStripStatusLabel.Visible)
+            Assert.True(main.ToolStripStatusLabel1.Visible)
+            Assert.NotNull(Child(Of Select_Form)(main))
+            Assert.True(p_license_ng)
+        Finally
+            main.Close()
+        End Try
     End Sub
 
 End Class
