@@ -97,20 +97,20 @@ Public Class Answerer
     End Function
 
     Private Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
+        Dim top As Form = Nothing
         For Each f As Form In Application.OpenForms
-            If f.Modal AndAlso f.Visible Then
-                Dim name As String = f.GetType().Name
-                Seen.Add(name & ":" & Texts(f))
-                If Actions.ContainsKey(name) Then
-                    Actions(name)(f)
-                ElseIf f.AcceptButton IsNot Nothing Then
-                    f.AcceptButton.PerformClick()
-                Else
-                    f.Close()
-                End If
-                Exit For
-            End If
+            If f.Modal AndAlso f.Visible Then top = f
         Next
+        If top Is Nothing Then Exit Sub
+        Dim name As String = top.GetType().Name
+        Seen.Add(name & ":" & Texts(top))
+        If Actions.ContainsKey(name) Then
+            Actions(name)(top)
+        ElseIf top.AcceptButton IsNot Nothing Then
+            top.AcceptButton.PerformClick()
+        Else
+            top.Close()
+        End If
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
