@@ -53,7 +53,7 @@ Partial Class ClearDialog
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Label2.Location = New System.Drawing.Point(12, 48)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(150, 12)
+        Me.Label2.Size = New System.Drawing.Size(150, 15)
         Me.Label2.Text = "スコア："
         '
         'Label11
@@ -68,7 +68,7 @@ Partial Class ClearDialog
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Label3.Location = New System.Drawing.Point(12, 70)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(150, 12)
+        Me.Label3.Size = New System.Drawing.Size(150, 15)
         Me.Label3.Text = "自己ベスト（前回まで）："
         '
         'Label12
@@ -83,7 +83,7 @@ Partial Class ClearDialog
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Label4.Location = New System.Drawing.Point(12, 92)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(150, 12)
+        Me.Label4.Size = New System.Drawing.Size(150, 15)
         Me.Label4.Text = "目標スコア："
         '
         'Label13
@@ -98,7 +98,7 @@ Partial Class ClearDialog
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Label5.Location = New System.Drawing.Point(12, 114)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(150, 12)
+        Me.Label5.Size = New System.Drawing.Size(150, 15)
         Me.Label5.Text = "正解数："
         '
         'Label14
@@ -113,7 +113,7 @@ Partial Class ClearDialog
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Label6.Location = New System.Drawing.Point(12, 136)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(150, 12)
+        Me.Label6.Size = New System.Drawing.Size(150, 15)
         Me.Label6.Text = "不正解数："
         '
         'Label15
@@ -128,7 +128,7 @@ Partial Class ClearDialog
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Label7.Location = New System.Drawing.Point(12, 158)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(150, 12)
+        Me.Label7.Size = New System.Drawing.Size(150, 15)
         Me.Label7.Text = "平均時間(秒)："
         '
         'Label16

@@ -49,7 +49,7 @@ Partial Class FailForm
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Label2.Location = New System.Drawing.Point(12, 48)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(150, 12)
+        Me.Label2.Size = New System.Drawing.Size(150, 15)
         Me.Label2.Text = "スコア："
         '
         'Label11
@@ -64,7 +64,7 @@ Partial Class FailForm
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Label3.Location = New System.Drawing.Point(12, 70)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(150, 12)
+        Me.Label3.Size = New System.Drawing.Size(150, 15)
         Me.Label3.Text = "正解数："
         '
         'Label14
@@ -79,7 +79,7 @@ Partial Class FailForm
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Label4.Location = New System.Drawing.Point(12, 92)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(150, 12)
+        Me.Label4.Size = New System.Drawing.Size(150, 15)
         Me.Label4.Text = "不正解数："
         '
         'Label15
@@ -94,7 +94,7 @@ Partial Class FailForm
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Label5.Location = New System.Drawing.Point(12, 114)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(150, 12)
+        Me.Label5.Size = New System.Drawing.Size(150, 15)
         Me.Label5.Text = "平均時間(秒)："
         '
         'Label16

@@ -35,14 +35,14 @@ Partial Class previous
         '
         Me.Label1.Location = New System.Drawing.Point(11, 9)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(218, 12)
+        Me.Label1.Size = New System.Drawing.Size(218, 15)
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'Label2
         '
         Me.Label2.Location = New System.Drawing.Point(243, 9)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(218, 12)
+        Me.Label2.Size = New System.Drawing.Size(218, 15)
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'RichTextBox1

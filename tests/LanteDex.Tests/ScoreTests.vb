@@ -119,6 +119,8 @@ Public Class ScoreTests
             Assert.Equal(0, .st1_total_time)
             Assert.Equal(90, .st1_prev_score)
             Assert.Equal("new memo", .memo)
+            ' A setting never changed keeps its default through Save.
+            Assert.Equal("2010/01/01", .today)
         End With
         Dim cancelled As New score
         cancelled.Show()
