@@ -51,7 +51,7 @@ Public Class ScoreTests
 
     <Fact>
     Public Sub ReportGoesToTopOfMemo()
-        LanteDex.My.MySettings.Default.Reset()
+        FreshSettings()
         StoreRecords()
         Dim s As New score
         s.Show()
@@ -69,7 +69,7 @@ Public Class ScoreTests
 
     <Fact>
     Public Sub EachClearButtonClearsItsOwnColumns()
-        LanteDex.My.MySettings.Default.Reset()
+        FreshSettings()
         StoreRecords()
         Dim s As New score
         s.Show()
@@ -100,7 +100,7 @@ Public Class ScoreTests
 
     <Fact>
     Public Sub SaveStoresTheBoxesAndCancelStoresNothing()
-        LanteDex.My.MySettings.Default.Reset()
+        FreshSettings()
         StoreRecords()
         Dim s As New score
         s.Show()

@@ -7,10 +7,20 @@ Imports System.Reflection
 Public Module TestSupport
 
     ''' <summary>
+    ''' Settings as on a new machine: no saved file.
+    ''' </summary>
+    Public Sub FreshSettings()
+        For Each file As String In IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", IO.SearchOption.AllDirectories)
+            If file.Contains("LanteDex.Tests") Then IO.File.Delete(file)
+        Next
+        LanteDex.My.MySettings.Default.Reload()
+    End Sub
+
+    ''' <summary>
     ''' Fresh settings and the main form, shown as at start (its Load opens Select_Form).
     ''' </summary>
     Public Function ShowMain() As MDIParent1
-        LanteDex.My.MySettings.Default.Reset()
+        FreshSettings()
         Dim main As MDIParent1 = LanteDex.My.MyProject.Forms.MDIParent1
         main.Show()
         Application.DoEvents()
