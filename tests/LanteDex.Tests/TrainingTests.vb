@@ -22,6 +22,7 @@ Public Class TrainingTests
             Assert.Equal(338, LanteDex.My.MySettings.Default.hs1)
             Assert.Equal(338, LanteDex.My.MySettings.Default.st1_prev_score)
             Assert.NotEqual("", LanteDex.My.MySettings.Default.hs1_dt)
+            Assert.Contains("ステージ1の自己ベストを更新しました．スコア：338, 時間：10秒，正解：15，不正解：0．", LanteDex.My.MySettings.Default.memo)
             Assert.Equal("338", f.h_score.Text)
             Assert.Equal("開始♪", f.Button11.Text)
         Finally
