@@ -5,6 +5,7 @@ Partial Public Class Form1
     '変数の宣言
     Dim w_stage As String
     Dim high_flg As Boolean
+    Dim mark_font As New Font("Lucida Sans Unicode", 16, FontStyle.Bold)
 
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
 
@@ -70,6 +71,7 @@ Partial Public Class Form1
             mForm.Left = Me.MdiParent.Left + Me.Left + 22
             mForm.Top = Me.MdiParent.Top + Me.Top + 204
             mForm.ShowDialog()
+            mForm.Dispose()
         End If
     End Sub
 
@@ -91,6 +93,7 @@ Partial Public Class Form1
             mForm.Left = Me.MdiParent.Left + Me.Left + 250
             mForm.Top = Me.MdiParent.Top + Me.Top + 204
             mForm.ShowDialog()
+            mForm.Dispose()
         End If
 
     End Sub
@@ -175,11 +178,11 @@ Partial Public Class Form1
             ' "@" and "#" in the box text are rewritten as "ɑ" and "g" in Lucida Sans Unicode.
             ' Find selects only the first match, so a second "@" or "#" stays as it is.
             If RichTextBox1.Find("@", RichTextBoxFinds.None) > -1 Then
-                RichTextBox1.SelectionFont = New Font("Lucida Sans Unicode", 16, FontStyle.Bold)
+                RichTextBox1.SelectionFont = mark_font
                 RichTextBox1.SelectedText = "ɑ"
             End If
             If RichTextBox1.Find("#", RichTextBoxFinds.None) > -1 Then
-                RichTextBox1.SelectionFont = New Font("Lucida Sans Unicode", 16, FontStyle.Bold)
+                RichTextBox1.SelectionFont = mark_font
                 RichTextBox1.SelectedText = "g"
             End If
 
@@ -235,11 +238,11 @@ Partial Public Class Form1
             RichTextBox2.SelectionStart = 0
             RichTextBox2.SelectionLength = 0
             If RichTextBox2.Find("@", RichTextBoxFinds.None) > -1 Then
-                RichTextBox2.SelectionFont = New Font("Lucida Sans Unicode", 16, FontStyle.Bold)
+                RichTextBox2.SelectionFont = mark_font
                 RichTextBox2.SelectedText = "ɑ"
             End If
             If RichTextBox2.Find("#", RichTextBoxFinds.None) > -1 Then
-                RichTextBox2.SelectionFont = New Font("Lucida Sans Unicode", 16, FontStyle.Bold)
+                RichTextBox2.SelectionFont = mark_font
                 RichTextBox2.SelectedText = "g"
             End If
 
@@ -322,6 +325,8 @@ Partial Public Class Form1
 
         ' Both images are cleared first, so a picture from the previous question does not stay
         ' when the new one has none.
+        If Not Button3.Image Is Nothing Then Button3.Image.Dispose()
+        If Not Button5.Image Is Nothing Then Button5.Image.Dispose()
         Button3.Image = Nothing
         Button5.Image = Nothing
         If CheckBox7.Checked Then
@@ -375,7 +380,7 @@ Partial Public Class Form1
     End Sub
 
     '[Sleep]内部で使用
-    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
+    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
     ''' <summary>
     ''' Adds one entry in front of My.Settings.memo, so the newest entry comes first. A new best is

@@ -222,6 +222,7 @@ Public Class ReviewForm
             xmsg.Left = Me.Left + 16
             xmsg.Top = Me.Top + 78
             xmsg.ShowDialog()
+            xmsg.Dispose()
         End If
     End Sub
 
@@ -232,6 +233,7 @@ Public Class ReviewForm
             xmsg.Left = Me.Left + 244
             xmsg.Top = Me.Top + 78
             xmsg.ShowDialog()
+            xmsg.Dispose()
         End If
     End Sub
 
@@ -242,6 +244,7 @@ Public Class ReviewForm
             xmsg.Left = Me.Left + 16
             xmsg.Top = Me.Top + 170
             xmsg.ShowDialog()
+            xmsg.Dispose()
         End If
 
     End Sub
@@ -253,6 +256,7 @@ Public Class ReviewForm
             xmsg.Left = Me.Left + 244
             xmsg.Top = Me.Top + 170
             xmsg.ShowDialog()
+            xmsg.Dispose()
         End If
     End Sub
 
@@ -263,6 +267,7 @@ Public Class ReviewForm
             xmsg.Left = Me.Left + 16
             xmsg.Top = Me.Top + 262
             xmsg.ShowDialog()
+            xmsg.Dispose()
         End If
     End Sub
 
@@ -273,6 +278,7 @@ Public Class ReviewForm
             xmsg.Left = Me.Left + 244
             xmsg.Top = Me.Top + 262
             xmsg.ShowDialog()
+            xmsg.Dispose()
         End If
     End Sub
 
@@ -289,19 +295,25 @@ Public Class ReviewForm
         RichTextBox12.Text = ""
         Button11.Text = ""
         Button12.Text = ""
+        If Not Button11.Image Is Nothing Then Button11.Image.Dispose()
         Button11.Image = Nothing
+        If Not Button12.Image Is Nothing Then Button12.Image.Dispose()
         Button12.Image = Nothing
         RichTextBox21.Text = ""
         RichTextBox22.Text = ""
         Button21.Text = ""
         Button22.Text = ""
+        If Not Button21.Image Is Nothing Then Button21.Image.Dispose()
         Button21.Image = Nothing
+        If Not Button22.Image Is Nothing Then Button22.Image.Dispose()
         Button22.Image = Nothing
         RichTextBox31.Text = ""
         RichTextBox32.Text = ""
         Button31.Text = ""
         Button32.Text = ""
+        If Not Button31.Image Is Nothing Then Button31.Image.Dispose()
         Button31.Image = Nothing
+        If Not Button32.Image Is Nothing Then Button32.Image.Dispose()
         Button32.Image = Nothing
 
         Button3.Enabled = True

@@ -237,6 +237,7 @@ Partial Public Class score
         ' The call is modal, so this screen waits here until the option form closes. This screen
         ' is not refreshed afterwards.
         Form.ShowDialog()
+        Form.Dispose()
 
 
     End Sub
@@ -254,6 +255,7 @@ Partial Public Class score
         p_where_from = "MGT"
 
         Form.ShowDialog()
+        Form.Dispose()
 
     End Sub
 End Class

@@ -2,7 +2,7 @@
    build makes this file into libkernel32.so beside LanteDex.exe. */
 #include <unistd.h>
 
-void Sleep(long ms)
+void Sleep(unsigned int ms)
 {
     usleep(ms * 1000);
 }
