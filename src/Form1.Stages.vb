@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' open, but the display and time-limit check below run on every tick.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim r2_player As FailForm
+        Dim FailForm1 As FailForm
 
         If p_stop_flg = 0 And p_msg_opened = 0 Then
             time = time + 1
@@ -138,8 +138,8 @@ Partial Public Class Form1
             Else
                 p_fail_flg = False
             End If
-            r2_player = New FailForm
-            r2_player.ShowDialog()
+            FailForm1 = New FailForm
+            FailForm1.ShowDialog()
 
             ' The run can only continue through Button11, which now reads "開始♪" again, while pause
             ' is disabled.

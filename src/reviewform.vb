@@ -7,7 +7,7 @@ Public Class ReviewForm
     Dim spell_leng As Integer   '全綴名の長さ
     Dim start_num As Integer    '最初の配列番号
     Dim page_num As Integer     'ページ数
-    Dim w_int As Integer        '表示ぺージ数
+    Dim page_total As Integer   '表示ぺージ数
 
     Dim terget_no As Integer    '発音する位置
     Dim terget_sw As Integer    '発音する男女スイッチ
@@ -30,13 +30,13 @@ Public Class ReviewForm
         page_num = 1
         ' Page count rounded up: 7 misses give (7 + 2) \ 3 = 3 pages, and 6 give 2. With 0 misses
         ' this shows 0.
-        w_int = (p_fail_count + 2) \ 3&
+        page_total = (p_fail_count + 2) \ 3
         ' The total is capped at 10, and Button7_Click stops at page 10, so at most 30 pairs can
         ' be reached.
-        If w_int > 10 Then
+        If page_total > 10 Then
             Label7.Text = "10"      '10ページを超えるときは10に固定
         Else
-            Label7.Text = CStr(w_int)
+            Label7.Text = CStr(page_total)
         End If
         Label6.Text = CStr(page_num)
         Button8.Enabled = False

@@ -228,7 +228,7 @@ Partial Public Class score
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         '当日分トレーニング　クリア
 
-        Dim Form As New Option_Form()
+        Dim Option_Form1 As New Option_Form()
 
         ' This must be set before ShowDialog, because the dialog is created and shown inside that
         ' call. A value set after it would only reach the next opening.
@@ -236,8 +236,8 @@ Partial Public Class score
 
         ' The call is modal, so this screen waits here until the option form closes. This screen
         ' is not refreshed afterwards.
-        Form.ShowDialog()
-        Form.Dispose()
+        Option_Form1.ShowDialog()
+        Option_Form1.Dispose()
 
 
     End Sub
@@ -248,14 +248,14 @@ Partial Public Class score
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         'トレーニング記録フォームへ
 
-        Dim Form As New Option_Form()
+        Dim Option_Form1 As New Option_Form()
 
         ' The same shared value is overwritten by each button, so the last click decides which
         ' value the dialog reads.
         p_where_from = "MGT"
 
-        Form.ShowDialog()
-        Form.Dispose()
+        Option_Form1.ShowDialog()
+        Option_Form1.Dispose()
 
     End Sub
 End Class
