@@ -1,9 +1,6 @@
 Option Strict On
 Option Explicit On
 
-Imports VB = Microsoft.VisualBasic
-Imports System.IO.File
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,9 +1,5 @@
-Imports System.Media
-Imports System.Windows.Forms.Keys
-
 Public Class ReviewForm
 
-    Dim aliasName As String = "MediaFile"
     Dim spell_leng As Integer   '全綴名の長さ
     Dim start_num As Integer    '最初の配列番号
     Dim page_num As Integer     'ページ数
