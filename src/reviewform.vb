@@ -1213,7 +1213,7 @@ Public Class ReviewForm
     Public Sub reset_count()
         correct_no = 0
         Label10.Text = CStr(correct_no)
-        Label10.ForeColor = Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Label10.ForeColor = Color.FromArgb(128, 128, 255)
         failure_flg = False
 
     End Sub
